@@ -282,20 +282,20 @@ Module Module_SaveLoad
             PrintLine(ff, "===========================================")
             ' TAB(22) moves output to print column 22. On load the padding is trimmed by
             ' ExtractParamName.
-            PrintLine(ff, "LedBeamAngle=" & TAB(22) & Form1.txt_LedBeamAngle.NumericValue.ToString)
-            PrintLine(ff, "LedMilliCandles=" & TAB(22) & Form1.txt_LedMilliCandles.NumericValue.ToString)
-            PrintLine(ff, "LedVoltage=" & TAB(22) & Form1.txt_LedVoltage.NumericValue.ToString)
-            PrintLine(ff, "LedCurrent=" & TAB(22) & Form1.txt_LedCurrent.NumericValue.ToString)
+            PrintLine(ff, "LedBeamAngle=", TAB(22), Form1.txt_LedBeamAngle.NumericValue.ToString)
+            PrintLine(ff, "LedMilliCandles=", TAB(22), Form1.txt_LedMilliCandles.NumericValue.ToString)
+            PrintLine(ff, "LedVoltage=", TAB(22), Form1.txt_LedVoltage.NumericValue.ToString)
+            PrintLine(ff, "LedCurrent=", TAB(22), Form1.txt_LedCurrent.NumericValue.ToString)
 
             PrintLine(ff, "")
             PrintLine(ff, " Array Params")
             PrintLine(ff, "===========================================")
-            PrintLine(ff, "ArrayResistors=" & TAB(22) & Form1.txt_ArrayResistors.NumericValue.ToString)
-            PrintLine(ff, "ArrayVoltageDrop=" & TAB(22) & Form1.txt_ArrayVoltageDrop.NumericValue.ToString)
-            PrintLine(ff, "ArrayRows=" & TAB(22) & Form1.txt_ArrayRows.NumericValue.ToString)
-            PrintLine(ff, "ArrayColumns=" & TAB(22) & Form1.txt_ArrayColumns.NumericValue.ToString)
-            PrintLine(ff, "ArraySupplyVoltage=" & TAB(22) & Form1.txt_ArraySupplyVoltage.NumericValue.ToString)
-            PrintLine(ff, "ArrayBeamAngle=" & TAB(22) & Form1.txt_ArrayBeamAngle.NumericValue.ToString)
+            PrintLine(ff, "ArrayResistors=", TAB(22), Form1.txt_ArrayResistors.NumericValue.ToString)
+            PrintLine(ff, "ArrayVoltageDrop=", TAB(22), Form1.txt_ArrayVoltageDrop.NumericValue.ToString)
+            PrintLine(ff, "ArrayRows=", TAB(22), Form1.txt_ArrayRows.NumericValue.ToString)
+            PrintLine(ff, "ArrayColumns=", TAB(22), Form1.txt_ArrayColumns.NumericValue.ToString)
+            PrintLine(ff, "ArraySupplyVoltage=", TAB(22), Form1.txt_ArraySupplyVoltage.NumericValue.ToString)
+            PrintLine(ff, "ArrayBeamAngle=", TAB(22), Form1.txt_ArrayBeamAngle.NumericValue.ToString)
 
             FileClose(ff)
         Catch ex As Exception
