@@ -258,6 +258,8 @@ Module Module_SaveLoad
                 End Select
             End While
             ff.Close()
+            ' Mono centres a CenterScreen form after Load, over the position just read; Manual keeps it.
+            Form1.StartPosition = FormStartPosition.Manual
         End If
 
         ' Runs even without an INI file, so the form is always fitted to the current screens.
