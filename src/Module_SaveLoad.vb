@@ -146,8 +146,8 @@ Module Module_SaveLoad
         f.Filter = "Led Param Files ( .txt )|*.txt|All Files|*.*"
 
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Only the bare file name is kept. It is later resolved against the current directory.
-            FileName = Path.GetFileName(f.FileName)
+            ' The full path is kept, so a file from any folder is found.
+            FileName = f.FileName
             ' The flag is held False while LoadParams fills the controls and is then set True,
             ' whatever its earlier value was.
             EventsAreEnabled = False
@@ -170,7 +170,7 @@ Module Module_SaveLoad
         f.Filter = "Led Param Files ( .txt )|*.txt|All Files|*.*"
 
         If f.ShowDialog = Windows.Forms.DialogResult.OK Then
-            FileName = Path.GetFileName(f.FileName)
+            FileName = f.FileName
             ' Adds .txt when it is missing, whichever filter was chosen.
             If FileName.EndsWith(".txt", System.StringComparison.InvariantCultureIgnoreCase) = False Then
                 FileName = FileName + ".txt"

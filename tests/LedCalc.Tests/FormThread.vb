@@ -37,4 +37,20 @@ Friend Module FormThread
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
+    ''' <summary>
+    ''' Types a file name into the next file dialog and presses its Enter button, as a user does. The
+    ''' timer ticks in the dialog's own message loop.
+    ''' </summary>
+    Friend Sub AnswerNextFileDialog(ByVal fullName As String)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) Not TypeOf x Is Form1)
+                               If dialog Is Nothing Then Return
+                               t.Dispose()
+                               dialog.ActiveControl.Text = fullName ' the file name box has the focus
+                               dialog.AcceptButton.PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
+
 End Module

@@ -45,6 +45,27 @@ Public Class SaveLoadTests
     End Sub
 
     <Fact>
+    Public Sub SaveAsAndLoad_UseTheFolderChosenInTheDialog()
+        OnNewForm1(Sub(f)
+                       Dim folder As String = Path.Combine(Path.GetTempPath, "LedCalc_Other")
+                       Directory.CreateDirectory(folder)
+                       Try
+                           f.txt_LedMilliCandles.Text = "9000"
+                           AnswerNextFileDialog(Path.Combine(folder, "Test_Other"))
+                           SaveFileAs()
+                           Assert.True(File.Exists(Path.Combine(folder, "Test_Other.txt")))
+
+                           f.txt_LedMilliCandles.Text = "100"
+                           AnswerNextFileDialog(Path.Combine(folder, "Test_Other.txt"))
+                           LoadFile()
+                           Assert.Equal(9000, f.txt_LedMilliCandles.NumericValue)
+                       Finally
+                           Directory.Delete(folder, True)
+                       End Try
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Load_IgnoresUnknownNamesAndLeavesMissingKeysAlone()
         OnNewForm1(Sub(f)
                        f.txt_ArrayRows.Text = "4"
