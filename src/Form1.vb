@@ -20,12 +20,14 @@ Public Class Form1
         Dim rectangle As New Rectangle(0, 0, MenuStrip1.Width, MenuStrip1.Height)
         Dim lgb As New System.Drawing.Drawing2D.LinearGradientBrush(rectangle, Color.White, Color.FromArgb(200, 200, 200), System.Drawing.Drawing2D.LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(lgb, rectangle)
+        lgb.Dispose()
     End Sub
 
     Private Sub ToolStrip1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles ToolStrip1.Paint
         Dim rectangle As New Rectangle(0, 0, ToolStrip1.Width, ToolStrip1.Height)
         Dim lgb As New System.Drawing.Drawing2D.LinearGradientBrush(rectangle, Color.White, Color.FromArgb(200, 200, 200), System.Drawing.Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(lgb, rectangle)
+        lgb.Dispose()
     End Sub
 
 #Region "LEDS"
