@@ -314,8 +314,6 @@ Public Class Form1
     End Sub
 
     Private Sub Calc_ArrayLumens()
-        Dim angle As Double = txt_LedBeamAngle.NumericValue
-        Dim mcd As Double = txt_LedMilliCandles.NumericValue
         txt_ArrayLumens.NumericValue = txt_LedLumen.NumericValue * txt_ArrayRows.NumericValue * txt_ArrayColumns.NumericValue
         txt_ArrayLumens.Refresh()
     End Sub
